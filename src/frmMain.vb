@@ -34,6 +34,8 @@ Ender:
     Private Sub rdbErrorDec_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rdbErrorDec.CheckedChanged
         On Error GoTo Ender
         If rdbErrorHex.Checked = False Then
+            ' The converted text was not typed, so the last key typed (a "-" say) must not filter it.
+            c = "0"
             ' Reads the hex text as a signed 32-bit code: when the top bit is set, 2^32 is
             ' subtracted, so "FFFFFFFF" gives 4294967295 - 4294967296 = -1.
             If (CType("&H" & txtErrorCode.Text, Long) And &H80000000) > 0 Then

@@ -73,6 +73,7 @@ Public Class FormTests
     Public Sub ErrorBaseSwitchKeepsTheSign()
         Dim box As TextBox = Find(Of TextBox)("txtErrorCode")
         box.Text = "C0040001"
+        Press(box, "-"c)
         Find(Of RadioButton)("rdbErrorDec").Checked = True
         Assert.Equal("-1073479679", box.Text)
         Find(Of RadioButton)("rdbErrorHex").Checked = True
