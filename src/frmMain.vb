@@ -167,6 +167,8 @@ Ender:
                 txtErrorCode.Text = txtErrorCode.Text.Replace(CType(c, String), "")
             End If
         Else
+            ' The box's CharacterCasing is Upper, so a typed letter stands in it upper-cased.
+            c = Char.ToUpper(c)
             If c < CType("0", Char) Or c > CType("9", Char) Then
                 bDecError = True
                 txtErrorCode.Text = txtErrorCode.Text.Replace(CType(c, String), "")
@@ -191,6 +193,7 @@ Ender:
                 txtQualityCode.Text = txtQualityCode.Text.Replace(CType(c, String), "")
             End If
         Else
+            c = Char.ToUpper(c)
             If c < CType("0", Char) Or c > CType("9", Char) Then
                 bDecError = True
                 txtQualityCode.Text = txtQualityCode.Text.Replace(CType(c, String), "")

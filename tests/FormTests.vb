@@ -19,10 +19,14 @@ Public Class FormTests
         Return CType(form.Controls.Find(name, True)(0), T)
     End Function
 
-    ' Raises KeyPress as a typed key does, then puts the key into the box unless it is Enter.
+    ' Raises KeyPress as a typed key does, then puts the key at the end of the box, in the box's
+    ' casing as typing does, unless it is Enter.
     Private Sub Press(ByVal box As TextBox, ByVal key As Char)
         GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(box, New Object() {New KeyPressEventArgs(key)})
-        If key <> ControlChars.Cr Then box.Text &= key
+        If key <> ControlChars.Cr Then
+            box.Select(box.TextLength, 0)
+            box.Paste(key)
+        End If
     End Sub
 
     Private Sub LookUp(ByVal box As String, ByVal value As String)
@@ -105,6 +109,12 @@ Public Class FormTests
         Find(Of RadioButton)("rdbErrorDec").Checked = True
         Press(box, "B"c)
         Assert.Equal("10", box.Text)
+        Press(box, "b"c)
+        Assert.Equal("10", box.Text)
+        Dim quality As TextBox = Find(Of TextBox)("txtQualityCode")
+        Find(Of RadioButton)("rdbQualityDec").Checked = True
+        Press(quality, "b"c)
+        Assert.Equal("0", quality.Text)
 
         box.Text = ""
         Assert.False(Find(Of Button)("cmdLookUp").Enabled)
