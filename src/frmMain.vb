@@ -160,7 +160,7 @@ Ender:
     Private Sub txtErrorCode_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtErrorCode.TextChanged
         If rdbErrorHex.Checked Then
             c = Char.ToUpper(c)
-            If (c >= CType("A", Char) And c <= CType("F", Char)) Or (c >= CType("0", Char) And c <= CType("9", Char)) Then
+            If (c >= "A"c And c <= "F"c) Or (c >= "0"c And c <= "9"c) Then
                 bHexError = False
             Else
                 bHexError = True
@@ -169,7 +169,7 @@ Ender:
         Else
             ' The box's CharacterCasing is Upper, so a typed letter stands in it upper-cased.
             c = Char.ToUpper(c)
-            If c < CType("0", Char) Or c > CType("9", Char) Then
+            If c < "0"c Or c > "9"c Then
                 bDecError = True
                 txtErrorCode.Text = txtErrorCode.Text.Replace(CType(c, String), "")
             End If
@@ -186,7 +186,7 @@ Ender:
     Private Sub txtQualityCode_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtQualityCode.TextChanged
         If rdbQualityHex.Checked Then
             c = Char.ToUpper(c)
-            If (c >= CType("A", Char) And c <= CType("F", Char)) Or (c >= CType("0", Char) And c <= CType("9", Char)) Then
+            If (c >= "A"c And c <= "F"c) Or (c >= "0"c And c <= "9"c) Then
                 bHexError = False
             Else
                 bHexError = True
@@ -194,7 +194,7 @@ Ender:
             End If
         Else
             c = Char.ToUpper(c)
-            If c < CType("0", Char) Or c > CType("9", Char) Then
+            If c < "0"c Or c > "9"c Then
                 bDecError = True
                 txtQualityCode.Text = txtQualityCode.Text.Replace(CType(c, String), "")
             End If
