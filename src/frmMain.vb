@@ -81,14 +81,11 @@ Ender:
         Dim objError As New OPCErrorCodes
         Dim objQuality As New OPCQualityCodes
         Dim code As Long
-        Dim scode As Long
-        Dim tag As Object
-
-        tag = TabControl1.SelectedTab.Tag
+        Dim qualityCode As Long
 
         ' The tab Tags are the strings "0" and "1" set in the designer, and Select Case converts
         ' them to compare with 0 and 1.
-        Select Case tag
+        Select Case TabControl1.SelectedTab.Tag
             Case 0
                 txtErrorDefinition.Text = ""
                 txtErrorDescription.Text = ""
@@ -111,15 +108,15 @@ Ender:
                 txtQualityDefinition.Text = ""
                 txtQualityDescription.Text = ""
                 If rdbQualityHex.Checked Then
-                    scode = CType("&H" & txtQualityCode.Text, Long)
+                    qualityCode = CType("&H" & txtQualityCode.Text, Long)
                 Else
-                    scode = CType(txtQualityCode.Text, Long)
+                    qualityCode = CType(txtQualityCode.Text, Long)
                 End If
                 ' Only the low byte reaches the lookup, so "1C0" becomes &H1C0 And &HFF = &HC0 =
                 ' 192.
-                scode = scode And &HFF
-                txtQualityDefinition.Text = objQuality.GetQualityDefinition(scode)
-                txtQualityDescription.Text = objQuality.GetQualityDescription(scode)
+                qualityCode = qualityCode And &HFF
+                txtQualityDefinition.Text = objQuality.GetQualityDefinition(qualityCode)
+                txtQualityDescription.Text = objQuality.GetQualityDescription(qualityCode)
                 txtQualityCode.SelectAll()
 
         End Select
