@@ -6,7 +6,7 @@ Public Class frmMain
     ''' <summary>
     ''' Starts as "0" so the designer's initial Text of "0" passes the TextChanged filter.
     ''' </summary>
-    Private c As Char = "0"
+    Private lastKey As Char = "0"
 
     Public Sub New()
         MyBase.New()
@@ -35,7 +35,7 @@ Ender:
         On Error GoTo Ender
         If rdbErrorHex.Checked = False Then
             ' The converted text was not typed, so the last key typed (a "-" say) must not filter it.
-            c = "0"
+            lastKey = "0"
             ' Reads the hex text as a signed 32-bit code: when the top bit is set, 2^32 is
             ' subtracted, so "FFFFFFFF" gives 4294967295 - 4294967296 = -1.
             If (CType("&H" & txtErrorCode.Text, Long) And &H80000000) > 0 Then
@@ -140,7 +140,7 @@ Ender:
     Private Sub txtErrorCode_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtErrorCode.KeyPress
         ' TextChanged checks only this last key, and removes every occurrence of it from the text
         ' when it is not allowed.
-        c = e.KeyChar
+        lastKey = e.KeyChar
         If ControlChars.Cr = e.KeyChar Then
             ' Calling the handler directly runs the lookup even while cmdLookUp is disabled.
             Call cmdLookUp_Click(sender, e)
@@ -148,7 +148,7 @@ Ender:
     End Sub
 
     Private Sub txtQualityCode_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtQualityCode.KeyPress
-        c = e.KeyChar
+        lastKey = e.KeyChar
         If ControlChars.Cr = e.KeyChar Then
             Call cmdLookUp_Click(sender, e)
         End If
@@ -156,19 +156,19 @@ Ender:
 
     Private Sub txtErrorCode_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtErrorCode.TextChanged
         If rdbErrorHex.Checked Then
-            c = Char.ToUpper(c)
-            If (c >= "A"c And c <= "F"c) Or (c >= "0"c And c <= "9"c) Then
+            lastKey = Char.ToUpper(lastKey)
+            If (lastKey >= "A"c And lastKey <= "F"c) Or (lastKey >= "0"c And lastKey <= "9"c) Then
                 bHexError = False
             Else
                 bHexError = True
-                txtErrorCode.Text = txtErrorCode.Text.Replace(CType(c, String), "")
+                txtErrorCode.Text = txtErrorCode.Text.Replace(CType(lastKey, String), "")
             End If
         Else
             ' The box's CharacterCasing is Upper, so a typed letter stands in it upper-cased.
-            c = Char.ToUpper(c)
-            If c < "0"c Or c > "9"c Then
+            lastKey = Char.ToUpper(lastKey)
+            If lastKey < "0"c Or lastKey > "9"c Then
                 bDecError = True
-                txtErrorCode.Text = txtErrorCode.Text.Replace(CType(c, String), "")
+                txtErrorCode.Text = txtErrorCode.Text.Replace(CType(lastKey, String), "")
             End If
         End If
         ' Disables the button while the box is empty.
@@ -182,18 +182,18 @@ Ender:
 
     Private Sub txtQualityCode_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtQualityCode.TextChanged
         If rdbQualityHex.Checked Then
-            c = Char.ToUpper(c)
-            If (c >= "A"c And c <= "F"c) Or (c >= "0"c And c <= "9"c) Then
+            lastKey = Char.ToUpper(lastKey)
+            If (lastKey >= "A"c And lastKey <= "F"c) Or (lastKey >= "0"c And lastKey <= "9"c) Then
                 bHexError = False
             Else
                 bHexError = True
-                txtQualityCode.Text = txtQualityCode.Text.Replace(CType(c, String), "")
+                txtQualityCode.Text = txtQualityCode.Text.Replace(CType(lastKey, String), "")
             End If
         Else
-            c = Char.ToUpper(c)
-            If c < "0"c Or c > "9"c Then
+            lastKey = Char.ToUpper(lastKey)
+            If lastKey < "0"c Or lastKey > "9"c Then
                 bDecError = True
-                txtQualityCode.Text = txtQualityCode.Text.Replace(CType(c, String), "")
+                txtQualityCode.Text = txtQualityCode.Text.Replace(CType(lastKey, String), "")
             End If
         End If
         If txtQualityCode.Text = "" Then
