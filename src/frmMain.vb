@@ -155,8 +155,9 @@ Ender:
     End Sub
 
     Private Sub txtErrorCode_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtErrorCode.TextChanged
+        ' The box's CharacterCasing is Upper, so a typed letter stands in it upper-cased.
+        lastKey = Char.ToUpper(lastKey)
         If rdbErrorHex.Checked Then
-            lastKey = Char.ToUpper(lastKey)
             If (lastKey >= "A"c And lastKey <= "F"c) Or (lastKey >= "0"c And lastKey <= "9"c) Then
                 bHexError = False
             Else
@@ -164,8 +165,6 @@ Ender:
                 txtErrorCode.Text = txtErrorCode.Text.Replace(CType(lastKey, String), "")
             End If
         Else
-            ' The box's CharacterCasing is Upper, so a typed letter stands in it upper-cased.
-            lastKey = Char.ToUpper(lastKey)
             If lastKey < "0"c Or lastKey > "9"c Then
                 bDecError = True
                 txtErrorCode.Text = txtErrorCode.Text.Replace(CType(lastKey, String), "")
@@ -181,8 +180,8 @@ Ender:
     End Sub
 
     Private Sub txtQualityCode_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtQualityCode.TextChanged
+        lastKey = Char.ToUpper(lastKey)
         If rdbQualityHex.Checked Then
-            lastKey = Char.ToUpper(lastKey)
             If (lastKey >= "A"c And lastKey <= "F"c) Or (lastKey >= "0"c And lastKey <= "9"c) Then
                 bHexError = False
             Else
@@ -190,7 +189,6 @@ Ender:
                 txtQualityCode.Text = txtQualityCode.Text.Replace(CType(lastKey, String), "")
             End If
         Else
-            lastKey = Char.ToUpper(lastKey)
             If lastKey < "0"c Or lastKey > "9"c Then
                 bDecError = True
                 txtQualityCode.Text = txtQualityCode.Text.Replace(CType(lastKey, String), "")
